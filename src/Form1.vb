@@ -8,7 +8,7 @@ Public Class Form1
     End Sub
 
     Sub CheckForUpdates()
-        Dim request As HttpWebRequest = DirectCast(WebRequest.Create("https://www.vendor.example/sw/CryptoCoinWealthBuilder/Update.txt?dl=1"), HttpWebRequest)
+        Dim request As HttpWebRequest = DirectCast(WebRequest.Create(My.Settings.UpdateServer & "Update.txt?dl=1"), HttpWebRequest)
         Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
         Dim reader As New StreamReader(response.GetResponseStream())
         Dim latestVersion As String = reader.ReadToEnd()
@@ -17,7 +17,7 @@ Public Class Form1
             MsgBox("CONGRATUALTIONS!.......SERVER UPDATE CHECK: Latest Version Running - ENJOY! :D", vbOKOnly + vbSystemModal, "Blockchain Message")
         Else
             MsgBox("UPDATE >>>AVAILABLE!<<< Download Will Begin After You Close This Box. NOTE: ALL PCs Now Block .exe files by default. You must remember to Run Anyway or Open File if blocked by your Firewall and anti-virus software.  This is a SAFE file! :=D", vbOKOnly + vbSystemModal, "Blockchain Message")
-            Process.Start("https://www.vendor.example/sw/CryptoCoinWealthBuilder/CryptoCoinWealthBuilder.exe?dl=1")
+            Process.Start(My.Settings.UpdateServer & "CryptoCoinWealthBuilder.exe?dl=1")
         End If
     End Sub
 

@@ -1,0 +1,78 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+Imports Crypto_Coin_Wealth_Builder_Program
+
+'WinForms under Mono wants one thread at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+'Serves one text as Update.txt on 127.0.0.1, and points My.Settings.UpdateServer at it.
+Friend NotInheritable Class UpdateServer
+    Implements IDisposable
+
+    Private ReadOnly listener As New HttpListener()
+
+    Public Sub New(latestVersion As String)
+        Dim address As String = FreeAddress()
+        listener.Prefixes.Add(address)
+        listener.Start()
+        Dim serving As New Thread(
+            Sub()
+                Try
+                    While True
+                        Dim context As HttpListenerContext = listener.GetContext()
+                        Dim body As Byte() = Text.Encoding.ASCII.GetBytes(If(context.Request.Url.AbsolutePath = "/Update.txt", latestVersion, ""))
+                        context.Response.StatusCode = If(body.Length > 0, 200, 404)
+                        context.Response.OutputStream.Write(body, 0, body.Length)
+                        context.Response.Close()
+                    End While
+                Catch ex As HttpListenerException
+                Catch ex As ObjectDisposedException
+                End Try
+            End Sub)
+        serving.IsBackground = True
+        serving.Start()
+        PointUpdateServerAt(address)
+    End Sub
+
+    'An address on 127.0.0.1 with a port that nothing listens on now.
+    Public Shared Function FreeAddress() As String
+        Dim probe As New TcpListener(IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
+        probe.Stop()
+        Return "http://127.0.0.1:" & port & "/"
+    End Function
+
+    Public Shared Sub PointUpdateServerAt(address As String)
+        Crypto_Coin_Wealth_Builder_Program.My.MySettings.Default("UpdateServer") = address
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        listener.Close()
+    End Sub
+End Class
+
+'Closes each "Blockchain Message" box as it opens, and keeps its text.
+Friend NotInheritable Class MessageBoxCloser
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Private WithEvents ticker As New System.Windows.Forms.Timer() With {.Interval = 100}
+
+    Public Sub New()
+        ticker.Start()
+    End Sub
+
+    Private Sub ticker_Tick(sender As Object, e As EventArgs) Handles ticker.Tick
+        For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Text = "Blockchain Message").ToList()
+            Messages.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+            box.Close()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ticker.Dispose()
+    End Sub
+End Class
