@@ -76,3 +76,32 @@ Friend NotInheritable Class MessageBoxCloser
         ticker.Dispose()
     End Sub
 End Class
+
+Friend Module Program
+
+    'Opens Form1 as the program does, its panes on stubs/mono-webkit; its update check finds the latest version.
+    Public Function OpenForm1() As Form1
+        Environment.SetEnvironmentVariable("MONO_BROWSER_ENGINE", "webkit")
+        Using server As New UpdateServer("1.0.0.0"), closer As New MessageBoxCloser()
+            Dim form As New Form1()
+            form.Show()
+            Return form
+        End Using
+    End Function
+
+    Public Function Panes(form As Form1) As WebBrowser()
+        Return {form.WebBrowser1, form.WebBrowser2, form.WebBrowser3, form.WebBrowser4, form.WebBrowser5, form.WebBrowser6}
+    End Function
+
+    'Clicks the item, having first sent each pane it names elsewhere, then checks those panes. The addresses
+    'are for panes 1, 2, 3... in turn; Nothing stands for a pane that the item leaves alone.
+    Public Sub AssertSends(form As Form1, item As ToolStripMenuItem, ParamArray addresses() As String)
+        For i As Integer = 0 To addresses.Length - 1
+            If addresses(i) IsNot Nothing Then Panes(form)(i).Navigate("http://elsewhere.invalid/")
+        Next
+        item.PerformClick()
+        For i As Integer = 0 To addresses.Length - 1
+            If addresses(i) IsNot Nothing Then Assert.Equal(New Uri(addresses(i)).AbsoluteUri, Panes(form)(i).Url.AbsoluteUri)
+        Next
+    End Sub
+End Module
