@@ -50,9 +50,10 @@ namespace Mono.WebKit
         void Show(int index)
         {
             current = index;
-            page.Text = history[index];
-            LoadStarted?.Invoke(this, new LoadStartedEventArgs(page.Text, null));
-            LoadCommited?.Invoke(this, new LoadCommitedEventArgs(page.Text));
+            string url = history[index];
+            page.Text = Uri.TryCreate(url, UriKind.Absolute, out Uri address) ? address.ToString() : url;
+            LoadStarted?.Invoke(this, new LoadStartedEventArgs(url, null));
+            LoadCommited?.Invoke(this, new LoadCommitedEventArgs(url));
         }
 
         public bool CanGoBack => current > 0;
