@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Imports System.IO
 Imports Crypto_Coin_Wealth_Builder_Program
 
@@ -26,43 +25,24 @@ Public Class DocumentAndFirefoxTests
     End Sub
 
     <Fact>
-    Public Sub AdCopyOpensItsDocumentBesideTheExe()
-        Using form As Form1 = OpenForm1()
-            'Mono's Process.Start(document) throws here: it never hands a document to a program.
-            Dim thrown As Win32Exception = Assert.Throws(Of Win32Exception)(Sub() form.AdCopyToolStripMenuItem.PerformClick())
-            Assert.Contains("Process.Start", thrown.StackTrace)
-            Shipped("Assets/Text/MasterAdCopyText.txt")
+    Public Sub AdCopyOpensItsDocumentBesideTheExeThenSendsPanes4And3()
+        Using xdgOpen As New RecordingProgram("xdg-open"), form As Form1 = OpenForm1()
+            AssertSends(form, form.AdCopyToolStripMenuItem, Nothing, Nothing, "http://vendor.example/TaskCMS", "http://ezarticlelink.com/articlespinner/free.php")
+            Assert.Equal(Shipped("Assets/Text/MasterAdCopyText.txt"), xdgOpen.NextRun())
         End Using
     End Sub
 
     <Fact>
     Public Sub FirefoxItemsHandTheirAddressToTheFirefoxFirstOnPath()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Dim opened As String = Path.Combine(folder, "opened")
-        File.WriteAllText(Path.Combine(folder, "Firefox"), "#!/bin/sh" & vbLf & "echo ""$@"" > '" & opened & "'" & vbLf)
-        Process.Start("chmod", "+x """ & Path.Combine(folder, "Firefox") & """").WaitForExit()
-        Dim searchPath As String = Environment.GetEnvironmentVariable("PATH")
-        Environment.SetEnvironmentVariable("PATH", folder & ":" & searchPath)
-        Try
-            Using form As Form1 = OpenForm1()
-                Dim addresses As New Dictionary(Of ToolStripMenuItem, String) From {
-                    {form.BitslerwinToolStripMenuItem, "http://bitsler.win/"},
-                    {form.MusicNotation2ToolStripMenuItem, "https://flat.io/score/000000000000000000000001#_=_"},
-                    {form.TelegramChatroomToolStripMenuItem, "https://t.me/joinchat/INVITE_PLACEHOLDER"}}
-                For Each item In addresses
-                    File.Delete(opened)
-                    item.Key.PerformClick()
-                    Dim waited As Stopwatch = Stopwatch.StartNew()
-                    While Not File.Exists(opened) AndAlso waited.Elapsed.TotalSeconds < 10
-                        Threading.Thread.Sleep(50)
-                    End While
-                    Assert.Equal(item.Value & vbLf, File.ReadAllText(opened))
-                Next
-            End Using
-        Finally
-            Environment.SetEnvironmentVariable("PATH", searchPath)
-            Directory.Delete(folder, True)
-        End Try
+        Using firefox As New RecordingProgram("Firefox"), form As Form1 = OpenForm1()
+            Dim addresses As New Dictionary(Of ToolStripMenuItem, String) From {
+                {form.BitslerwinToolStripMenuItem, "http://bitsler.win/"},
+                {form.MusicNotation2ToolStripMenuItem, "https://flat.io/score/000000000000000000000001#_=_"},
+                {form.TelegramChatroomToolStripMenuItem, "https://t.me/joinchat/INVITE_PLACEHOLDER"}}
+            For Each item In addresses
+                item.Key.PerformClick()
+                Assert.Equal(item.Value, firefox.NextRun())
+            Next
+        End Using
     End Sub
 End Class

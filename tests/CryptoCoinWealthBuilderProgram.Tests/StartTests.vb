@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Imports System.Net
 Imports Crypto_Coin_Wealth_Builder_Program
 
@@ -23,12 +22,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub AnotherVersionOnTheServerTellsOfTheUpdateThenStartsTheDownload()
-        Using server As New UpdateServer("1.0.0.1"), closer As New MessageBoxCloser(), form As New Form1()
-            'Mono's Process.Start(url) throws here: it never hands an address to a browser.
-            Dim thrown As Win32Exception = Assert.Throws(Of Win32Exception)(Sub() form.CheckForUpdates())
-            Assert.Contains("Process.Start", thrown.StackTrace)
+        Using server As New UpdateServer("1.0.0.1"), closer As New MessageBoxCloser(), xdgOpen As New RecordingProgram("xdg-open"), form As New Form1()
+            form.CheckForUpdates()
             Assert.Single(closer.Messages)
             Assert.StartsWith("UPDATE >>>AVAILABLE!<<<", closer.Messages(0))
+            Assert.Equal(Crypto_Coin_Wealth_Builder_Program.My.MySettings.Default.UpdateServer & "CryptoCoinWealthBuilder.exe?dl=1", xdgOpen.NextRun())
         End Using
     End Sub
 

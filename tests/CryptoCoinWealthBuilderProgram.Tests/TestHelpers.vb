@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
@@ -74,6 +75,39 @@ Friend NotInheritable Class MessageBoxCloser
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
+    End Sub
+End Class
+
+'Puts a script of the given name first on PATH that records the arguments of each run, and gives them back.
+Friend NotInheritable Class RecordingProgram
+    Implements IDisposable
+
+    Private ReadOnly folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+    Private ReadOnly searchPath As String = Environment.GetEnvironmentVariable("PATH")
+
+    Public Sub New(name As String)
+        Directory.CreateDirectory(folder)
+        Dim script As String = Path.Combine(folder, name)
+        File.WriteAllText(script, "#!/bin/sh" & vbLf & "cd '" & folder & "' && echo ""$@"" > run && mv run ran" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & script & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", folder & ":" & searchPath)
+    End Sub
+
+    'Waits up to ten seconds for the next run, and gives its arguments.
+    Public Function NextRun() As String
+        Dim ran As String = Path.Combine(folder, "ran")
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        While Not File.Exists(ran) AndAlso waited.Elapsed.TotalSeconds < 10
+            Thread.Sleep(50)
+        End While
+        Dim arguments As String = File.ReadAllText(ran).TrimEnd(ControlChars.Lf)
+        File.Delete(ran)
+        Return arguments
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Environment.SetEnvironmentVariable("PATH", searchPath)
+        Directory.Delete(folder, True)
     End Sub
 End Class
 
