@@ -4,14 +4,19 @@ Imports System.Net
 
 Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.CheckForUpdates()
+        Try
+            Me.CheckForUpdates()
+        Catch ex As WebException
+        End Try
     End Sub
 
     Sub CheckForUpdates()
         Dim request As HttpWebRequest = DirectCast(WebRequest.Create(My.Settings.UpdateServer & "Update.txt?dl=1"), HttpWebRequest)
         Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
         Dim reader As New StreamReader(response.GetResponseStream())
-        Dim latestVersion As String = reader.ReadToEnd()
+        Dim latestVersion As String = reader.ReadToEnd().Trim()
+        reader.Close()
+        response.Close()
         Dim currentVersion As String = Application.ProductVersion
         If latestVersion = currentVersion Then
             MsgBox("CONGRATUALTIONS!.......SERVER UPDATE CHECK: Latest Version Running - ENJOY! :D", vbOKOnly + vbSystemModal, "Blockchain Message")

@@ -31,10 +31,27 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AnUnreachableServerFailsTheUpdateCheck()
+    Public Sub AVersionFileEndingInANewlineIsTheSameVersion()
+        Using server As New UpdateServer("1.0.0.0" & vbCrLf), closer As New MessageBoxCloser(), xdgOpen As New RecordingProgram("xdg-open"), form As New Form1()
+            form.CheckForUpdates()
+            Assert.Equal({"CONGRATUALTIONS!.......SERVER UPDATE CHECK: Latest Version Running - ENJOY! :D"}, closer.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AnUnreachableServerFailsTheUpdateCheckButForm1StillOpens()
         UpdateServer.PointUpdateServerAt(UpdateServer.FreeAddress())
         Using closer As New MessageBoxCloser(), form As New Form1()
             Assert.Throws(Of WebException)(Sub() form.CheckForUpdates())
+            Assert.Empty(closer.Messages)
+            Dim shown As Boolean
+            AddHandler form.Shown,
+                Sub()
+                    shown = True
+                    form.Close()
+                End Sub
+            Application.Run(form)
+            Assert.True(shown)
             Assert.Empty(closer.Messages)
         End Using
     End Sub
