@@ -35,7 +35,7 @@ Partial Class Form1
         Me.DebtReliefToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HostingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BizStartUpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HouseBuyingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DiabetesProgramToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BehavioralProgramToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CLASSIFIEDMININGToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -101,7 +101,7 @@ Partial Class Form1
         Me.AdGraphicsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DisplayAdsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MiningLinksToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CRYPTOANALYSISToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CryptopiaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CoinExchangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CryptoHubToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -115,7 +115,7 @@ Partial Class Form1
         Me.Calculator1com3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MusicNotation2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HangoutsGoogleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CurrentTime5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CurrentTime6ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TelegramChatroomToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FULLSCOPESToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EthereumToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -187,7 +187,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ABOUTMIDASToolStripMenuItem, Me.HOWTOMINEToolStripMenuItem, Me.CLASSIFIEDMININGToolStripMenuItem, Me.BIZOPPFORUMSToolStripMenuItem, Me.CRYPTOFORUMSToolStripMenuItem, Me.DEEPMININGLOCALToolStripMenuItem, Me.WIDEMININGToolStripMenuItem, Me.ASSETSToolStripMenuItem, Me.CRToolStripMenuItem, Me.MINIMININGToolStripMenuItem, Me.UTILITIESToolStripMenuItem, Me.FULLSCOPESToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ABOUTMIDASToolStripMenuItem, Me.HOWTOMINEToolStripMenuItem, Me.CLASSIFIEDMININGToolStripMenuItem, Me.BIZOPPFORUMSToolStripMenuItem, Me.CRYPTOFORUMSToolStripMenuItem, Me.DEEPMININGLOCALToolStripMenuItem, Me.WIDEMININGToolStripMenuItem, Me.ASSETSToolStripMenuItem, Me.CRYPTOANALYSISToolStripMenuItem, Me.MINIMININGToolStripMenuItem, Me.UTILITIESToolStripMenuItem, Me.FULLSCOPESToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1599, 24)
@@ -202,7 +202,7 @@ Partial Class Form1
         '
         'HOWTOMINEToolStripMenuItem
         '
-        Me.HOWTOMINEToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.INSTRUCTIONSToolStripMenuItem, Me.DebtReliefToolStripMenuItem, Me.HostingToolStripMenuItem, Me.BizStartUpToolStripMenuItem, Me.HToolStripMenuItem, Me.DiabetesProgramToolStripMenuItem, Me.BehavioralProgramToolStripMenuItem})
+        Me.HOWTOMINEToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.INSTRUCTIONSToolStripMenuItem, Me.DebtReliefToolStripMenuItem, Me.HostingToolStripMenuItem, Me.BizStartUpToolStripMenuItem, Me.HouseBuyingToolStripMenuItem, Me.DiabetesProgramToolStripMenuItem, Me.BehavioralProgramToolStripMenuItem})
         Me.HOWTOMINEToolStripMenuItem.Name = "HOWTOMINEToolStripMenuItem"
         Me.HOWTOMINEToolStripMenuItem.Size = New System.Drawing.Size(62, 20)
         Me.HOWTOMINEToolStripMenuItem.Text = "MINING"
@@ -231,11 +231,11 @@ Partial Class Form1
         Me.BizStartUpToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
         Me.BizStartUpToolStripMenuItem.Text = "Biz Start-Up"
         '
-        'HToolStripMenuItem
+        'HouseBuyingToolStripMenuItem
         '
-        Me.HToolStripMenuItem.Name = "HToolStripMenuItem"
-        Me.HToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
-        Me.HToolStripMenuItem.Text = "House Buying"
+        Me.HouseBuyingToolStripMenuItem.Name = "HouseBuyingToolStripMenuItem"
+        Me.HouseBuyingToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.HouseBuyingToolStripMenuItem.Text = "House Buying"
         '
         'DiabetesProgramToolStripMenuItem
         '
@@ -634,12 +634,12 @@ Partial Class Form1
         Me.MiningLinksToolStripMenuItem.Size = New System.Drawing.Size(142, 22)
         Me.MiningLinksToolStripMenuItem.Text = "Mining Links"
         '
-        'CRToolStripMenuItem
+        'CRYPTOANALYSISToolStripMenuItem
         '
-        Me.CRToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CryptopiaToolStripMenuItem, Me.CoinExchangeToolStripMenuItem, Me.CryptoHubToolStripMenuItem, Me.CryptoSlateToolStripMenuItem})
-        Me.CRToolStripMenuItem.Name = "CRToolStripMenuItem"
-        Me.CRToolStripMenuItem.Size = New System.Drawing.Size(120, 20)
-        Me.CRToolStripMenuItem.Text = "CRYPTO-ANALYSIS"
+        Me.CRYPTOANALYSISToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CryptopiaToolStripMenuItem, Me.CoinExchangeToolStripMenuItem, Me.CryptoHubToolStripMenuItem, Me.CryptoSlateToolStripMenuItem})
+        Me.CRYPTOANALYSISToolStripMenuItem.Name = "CRYPTOANALYSISToolStripMenuItem"
+        Me.CRYPTOANALYSISToolStripMenuItem.Size = New System.Drawing.Size(120, 20)
+        Me.CRYPTOANALYSISToolStripMenuItem.Text = "CRYPTO-ANALYSIS"
         '
         'CryptopiaToolStripMenuItem
         '
@@ -693,7 +693,7 @@ Partial Class Form1
         '
         'UTILITIESToolStripMenuItem
         '
-        Me.UTILITIESToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Calculator3ToolStripMenuItem, Me.Calculator1com3ToolStripMenuItem, Me.MusicNotation2ToolStripMenuItem, Me.HangoutsGoogleToolStripMenuItem, Me.CurrentTime5ToolStripMenuItem, Me.TelegramChatroomToolStripMenuItem})
+        Me.UTILITIESToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Calculator3ToolStripMenuItem, Me.Calculator1com3ToolStripMenuItem, Me.MusicNotation2ToolStripMenuItem, Me.HangoutsGoogleToolStripMenuItem, Me.CurrentTime6ToolStripMenuItem, Me.TelegramChatroomToolStripMenuItem})
         Me.UTILITIESToolStripMenuItem.Name = "UTILITIESToolStripMenuItem"
         Me.UTILITIESToolStripMenuItem.Size = New System.Drawing.Size(68, 20)
         Me.UTILITIESToolStripMenuItem.Text = "UTILITIES"
@@ -722,11 +722,11 @@ Partial Class Form1
         Me.HangoutsGoogleToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
         Me.HangoutsGoogleToolStripMenuItem.Text = "Hangouts-Google"
         '
-        'CurrentTime5ToolStripMenuItem
+        'CurrentTime6ToolStripMenuItem
         '
-        Me.CurrentTime5ToolStripMenuItem.Name = "CurrentTime5ToolStripMenuItem"
-        Me.CurrentTime5ToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
-        Me.CurrentTime5ToolStripMenuItem.Text = "Current Time - 6"
+        Me.CurrentTime6ToolStripMenuItem.Name = "CurrentTime6ToolStripMenuItem"
+        Me.CurrentTime6ToolStripMenuItem.Size = New System.Drawing.Size(180, 22)
+        Me.CurrentTime6ToolStripMenuItem.Text = "Current Time - 6"
         '
         'TelegramChatroomToolStripMenuItem
         '
@@ -986,7 +986,7 @@ Partial Class Form1
     Friend WithEvents DisplayAdsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MiningLinksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WebBrowser5 As System.Windows.Forms.WebBrowser
-    Friend WithEvents CRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CRYPTOANALYSISToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CryptopiaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CoinExchangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CryptoHubToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -1011,10 +1011,10 @@ Partial Class Form1
     Friend WithEvents DebtReliefToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HostingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BizStartUpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HouseBuyingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiabetesProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BehavioralProgramToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CurrentTime5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CurrentTime6ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TelegramChatroomToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CryptoSlateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents INSTAGRAMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

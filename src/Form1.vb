@@ -405,7 +405,7 @@ Public Class Form1
         WebBrowser4.Navigate("https://classiphorium.com/")
     End Sub
 
-    Private Sub HToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HToolStripMenuItem.Click
+    Private Sub HouseBuyingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HouseBuyingToolStripMenuItem.Click
         WebBrowser1.Navigate("")
         WebBrowser2.Navigate("")
         WebBrowser3.Navigate(Application.StartupPath & "\Resources\CUNA HBOA.pdf")
@@ -426,7 +426,7 @@ Public Class Form1
         WebBrowser4.Navigate("https://classiphorium.com/")
     End Sub
 
-    Private Sub CurrentTime5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentTime5ToolStripMenuItem.Click
+    Private Sub CurrentTime6ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentTime6ToolStripMenuItem.Click
         WebBrowser6.Navigate("http://clocktab.com")
     End Sub
 

@@ -18,7 +18,7 @@ Public Class DocumentAndFirefoxTests
             AssertSends(form, form.DebtReliefToolStripMenuItem, Nothing, Nothing, Shipped("Resources/DRAP2.pdf"))
             AssertSends(form, form.HostingToolStripMenuItem, Nothing, Nothing, Shipped("Resources/INSTRUCTIONS-TM.pdf"))
             AssertSends(form, form.BizStartUpToolStripMenuItem, Nothing, Nothing, Shipped("Resources/IYB.pdf"))
-            AssertSends(form, form.HToolStripMenuItem, Nothing, Nothing, Shipped("Resources/CUNA HBOA.pdf"))
+            AssertSends(form, form.HouseBuyingToolStripMenuItem, Nothing, Nothing, Shipped("Resources/CUNA HBOA.pdf"))
             AssertSends(form, form.DiabetesProgramToolStripMenuItem, Nothing, Nothing, Shipped("Resources/DHBP.pdf"))
             AssertSends(form, form.BehavioralProgramToolStripMenuItem, Nothing, Nothing, Shipped("Resources/ADHD Program.pdf"))
         End Using

@@ -55,7 +55,7 @@ Public Class PaneTests
     Public Sub HowToMineItemsBlankPanes1And2AndSendPane4ToClassiphorium()
         Using form As Form1 = OpenForm1()
             For Each item As ToolStripMenuItem In {form.DebtReliefToolStripMenuItem, form.HostingToolStripMenuItem, form.BizStartUpToolStripMenuItem,
-                                                   form.HToolStripMenuItem, form.DiabetesProgramToolStripMenuItem, form.BehavioralProgramToolStripMenuItem}
+                                                   form.HouseBuyingToolStripMenuItem, form.DiabetesProgramToolStripMenuItem, form.BehavioralProgramToolStripMenuItem}
                 AssertSends(form, item, "about:blank", "about:blank", Nothing, "https://classiphorium.com/")
             Next
         End Using
@@ -177,7 +177,7 @@ Public Class PaneTests
                         "https://www.google.com/search?num=100&newwindow=1&source=hp&ei=NcekWqqRN4KjzwKt0Z_wCg&q=calculator&oq=calculator&gs_l=psy-ab.3..0l10.2996.6582.0.6863.13.10.0.1.1.0.91.687.9.10.0....0...1c.1.64.psy-ab..2.10.700.0..0i131k1.55.6WjCiUlmxU4")
             AssertSends(form, form.Calculator1com3ToolStripMenuItem, Nothing, Nothing, Nothing, "http://calculator-1.com/")
             AssertSends(form, form.HangoutsGoogleToolStripMenuItem, Nothing, Nothing, "https://hangouts.google.com/")
-            AssertSends(form, form.CurrentTime5ToolStripMenuItem, Nothing, Nothing, Nothing, Nothing, Nothing, "http://clocktab.com")
+            AssertSends(form, form.CurrentTime6ToolStripMenuItem, Nothing, Nothing, Nothing, Nothing, Nothing, "http://clocktab.com")
         End Using
     End Sub
 
