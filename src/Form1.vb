@@ -355,8 +355,7 @@ Public Class Form1
     End Sub
    
     Private Sub BitslerwinToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BitslerwinToolStripMenuItem.Click
-        Dim url As String = "http://bitsler.win/"
-        Process.Start("Firefox", url)
+        Process.Start("Firefox", "http://bitsler.win/")
     End Sub
     
     Private Sub LearnTradingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LearnTradingToolStripMenuItem.Click
@@ -372,8 +371,7 @@ Public Class Form1
     End Sub
 
     Private Sub MusicNotation2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MusicNotation2ToolStripMenuItem.Click
-        Dim url As String = "https://flat.io/score/000000000000000000000001#_=_"
-        Process.Start("Firefox", url)
+        Process.Start("Firefox", "https://flat.io/score/000000000000000000000001#_=_")
     End Sub
 
     Private Sub FULLSCOPESToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FULLSCOPESToolStripMenuItem.Click
@@ -431,8 +429,7 @@ Public Class Form1
     End Sub
 
     Private Sub TelegramChatroomToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TelegramChatroomToolStripMenuItem.Click
-        Dim url As String = "https://t.me/joinchat/INVITE_PLACEHOLDER"
-        Process.Start("Firefox", url)
+        Process.Start("Firefox", "https://t.me/joinchat/INVITE_PLACEHOLDER")
     End Sub
 
     Private Sub CryptoSlateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CryptoSlateToolStripMenuItem.Click
